@@ -41,7 +41,7 @@ Public Class cryptform
         ' Loop through the byte array, convert each byte
         ' to a hex value concatenating to the string.
         For i = 0 To myByteArray.Length - 1
-            myHexString.Append(myByteArray(i).ToString("x"))
+            myHexString.Append(myByteArray(i).ToString("x2"))
         Next i
         'hex done
         For n = 1 To 2
