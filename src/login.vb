@@ -24,7 +24,7 @@ Public Class login
         Dim value As String = de3
 
         ' The password box text, then "ofthe", then the username box text, then that suffix, is
-        ' the whole string compared with the fixed code.
+        ' the whole string compared with the code in App.config.
         confirmation.Text = password.Text & "ofthe" & username.Text & value
 
         If count >= 3 Then
@@ -38,7 +38,7 @@ Public Class login
         End If
         If count < 3 Then
 
-            If confirmation.Text = "killerofthebees54" Then
+            If confirmation.Text = Configuration.ConfigurationManager.AppSettings("code") Then
 
                 confirmation.Text = "Correct"
                 Me.Hide()

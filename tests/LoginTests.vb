@@ -20,4 +20,28 @@ Public Class LoginTests
         Assert.Contains(Application.OpenForms.OfType(Of main)(), Function(f) f.Visible)
     End Sub
 
+    ' The code comes from the settings: another domain reads a config file that holds another one.
+    <Fact>
+    Public Sub ACodeChangedInTheSettingsIsTheRightEntry()
+        Dim file As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(file, "<configuration><appSettings><add key=""code"" value=""killerofthewasps54"" /></appSettings></configuration>")
+        Dim domain = AppDomain.CreateDomain("changed code", Nothing, New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory, .ConfigurationFile = file})
+        Try
+            domain.DoCallBack(AddressOf EnterKillerAndWasps)
+            Assert.Equal("Correct", domain.GetData("confirmation"))
+        Finally
+            AppDomain.Unload(domain)
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    Private Shared Sub EnterKillerAndWasps()
+        Dim form As New login()
+        form.Show()
+        form.Controls("password").Text = "killer"
+        form.Controls("username").Text = "wasps"
+        CType(form.Controls("enter1"), Button).PerformClick()
+        AppDomain.CurrentDomain.SetData("confirmation", form.Controls("confirmation").Text)
+    End Sub
+
 End Class
