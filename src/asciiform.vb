@@ -17,7 +17,8 @@ Partial Public Class asciiform
             ' Asc reads only the first character, and MaxLength 1 keeps the box to one character.
             txtAscii.Text = Asc(txtChar.Text)
             txtBinary.Text = CLS.Cal_CharToBinary(txtChar.Text)
-        Else
+        ElseIf txtAscii.Text <> "" Then
+            ' txtBinary_TextChanged empties txtAscii before txtChar, so a partial binary entry stays.
             txtAscii.Text = Nothing
             txtBinary.Text = Nothing
         End If
@@ -30,7 +31,7 @@ Partial Public Class asciiform
 
     Private Sub txtBinary_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBinary.TextChanged
         ' Only an input of exactly 8 digits is converted, and any other length clears both other
-        ' boxes. Setting txtChar here raises txtChar_TextChanged, which rewrites txtBinary.
+        ' boxes. Setting txtChar here raises txtChar_TextChanged, which rewrites an 8-digit txtBinary.
         If Len(txtBinary.Text) = 8 Then
             txtAscii.Text = CLS.Cal_BinaryToAsci(txtBinary.Text)
             txtChar.Text = Chr(Val(txtAscii.Text))

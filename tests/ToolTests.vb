@@ -12,9 +12,15 @@ Public Class ToolTests
             Assert.Equal("97", form.Controls("txtAscii").Text)
             Assert.Equal("a", form.Controls("txtChar").Text)
 
-            form.Controls("txtBinary").Text = "0110"
+            form.Controls("txtBinary").Text = "0110000"
             Assert.Equal("", form.Controls("txtAscii").Text)
             Assert.Equal("", form.Controls("txtChar").Text)
+            Assert.Equal("0110000", form.Controls("txtBinary").Text)
+
+            form.Controls("txtChar").Text = "B"
+            form.Controls("txtChar").Text = ""
+            Assert.Equal("", form.Controls("txtAscii").Text)
+            Assert.Equal("", form.Controls("txtBinary").Text)
         End Using
     End Sub
 
