@@ -12,21 +12,29 @@ Public Class cryptform
         decrypt100.Text = StrReverse(decrypt101.Text)
         aa = decrypt100.Text
         finalhex = ""
-        For i = 0 To (aa.Length - 2) Step 2
-            finalhex = finalhex & Chr(CInt("&H" & aa.Substring(i, 2)))
-        Next i
-        decrypt99.Text = finalhex
-        'Then we do 2 "hex to ascii" conversions...
-        For n = 1 To 2
-            finalhex = ""
-            aa = decrypt98.Text
-            For i = 0 To (aa.Length - 2) Step 2
+        Try
+            ' An odd last character has no pair, so Substring throws for it as CInt does for a pair
+            ' that is not hex.
+            For i = 0 To (aa.Length - 1) Step 2
                 finalhex = finalhex & Chr(CInt("&H" & aa.Substring(i, 2)))
             Next i
-            decrypt98.Text = StrReverse(decrypt99.Text)
-            decrypt97.Text = finalhex
-            decrypt96.Text = Replace$(decrypt97.Text, "Ú", vbCrLf, 1)
-        Next n
+            decrypt99.Text = finalhex
+            'Then we do 2 "hex to ascii" conversions...
+            For n = 1 To 2
+                finalhex = ""
+                aa = decrypt98.Text
+                For i = 0 To (aa.Length - 1) Step 2
+                    finalhex = finalhex & Chr(CInt("&H" & aa.Substring(i, 2)))
+                Next i
+                decrypt98.Text = StrReverse(decrypt99.Text)
+                decrypt97.Text = finalhex
+                decrypt96.Text = Replace$(decrypt97.Text, "Ú", vbCrLf, 1)
+            Next n
+        Catch ex As Exception
+            ' The next click's first pass reads decrypt98, so no half-decoded text is left there.
+            decrypt98.Text = ""
+            MsgBox("Not Encrypted Text")
+        End Try
     End Sub
 
     Private Sub encrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles encrypt.Click
