@@ -20,8 +20,8 @@ Partial Class login
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(login))
-        Me.password = New System.Windows.Forms.TextBox
         Me.username = New System.Windows.Forms.TextBox
+        Me.password = New System.Windows.Forms.TextBox
         Me.usernamelabel = New System.Windows.Forms.Label
         Me.passwordlabel = New System.Windows.Forms.Label
         Me.confirmationlabel = New System.Windows.Forms.Label
@@ -35,21 +35,21 @@ Partial Class login
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'password
-        '
-        Me.password.Location = New System.Drawing.Point(377, 241)
-        Me.password.Name = "password"
-        Me.password.Size = New System.Drawing.Size(198, 20)
-        Me.password.TabIndex = 1
-        '
         'username
         '
-        Me.username.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.username.Location = New System.Drawing.Point(377, 267)
+        Me.username.Location = New System.Drawing.Point(377, 241)
         Me.username.Name = "username"
-        Me.username.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.username.Size = New System.Drawing.Size(198, 20)
-        Me.username.TabIndex = 2
+        Me.username.TabIndex = 1
+        '
+        'password
+        '
+        Me.password.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.password.Location = New System.Drawing.Point(377, 267)
+        Me.password.Name = "password"
+        Me.password.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.password.Size = New System.Drawing.Size(198, 20)
+        Me.password.TabIndex = 2
         '
         'usernamelabel
         '
@@ -160,8 +160,8 @@ Partial Class login
         Me.Controls.Add(Me.confirmationlabel)
         Me.Controls.Add(Me.passwordlabel)
         Me.Controls.Add(Me.usernamelabel)
-        Me.Controls.Add(Me.username)
         Me.Controls.Add(Me.password)
+        Me.Controls.Add(Me.username)
         Me.Controls.Add(Me.enter1)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.PictureBox2)
@@ -179,8 +179,8 @@ Partial Class login
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents password As System.Windows.Forms.TextBox
     Friend WithEvents username As System.Windows.Forms.TextBox
+    Friend WithEvents password As System.Windows.Forms.TextBox
     Friend WithEvents usernamelabel As System.Windows.Forms.Label
     Friend WithEvents passwordlabel As System.Windows.Forms.Label
     Friend WithEvents confirmationlabel As System.Windows.Forms.Label

@@ -23,9 +23,9 @@ Public Class login
     Private Sub enter1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles enter1.Click
         Dim value As String = de3
 
-        ' The password box text, then "ofthe", then the username box text, then that suffix, is
+        ' The username box text, then "ofthe", then the password box text, then that suffix, is
         ' the whole string compared with the code in App.config.
-        confirmation.Text = password.Text & "ofthe" & username.Text & value
+        confirmation.Text = username.Text & "ofthe" & password.Text & value
 
         If count >= 3 Then
 
@@ -70,12 +70,12 @@ Public Class login
     ''' <summary>
     ''' Enter in either box acts as an enter1 click.
     ''' </summary>
-    Private Sub username_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles password.KeyPress
+    Private Sub username_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles username.KeyPress
         If e.KeyChar = CType(ChrW(Keys.Enter), Char) Then
             enter1.PerformClick()
         End If
     End Sub
-    Private Sub password_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles username.KeyPress
+    Private Sub password_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles password.KeyPress
         If e.KeyChar = CType(ChrW(Keys.Enter), Char) Then
             enter1.PerformClick()
         End If

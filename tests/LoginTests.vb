@@ -6,14 +6,14 @@ Public Class LoginTests
     Public Sub WrongEntryIsRefusedAndRightOneShowsMain()
         Dim form As New login()
         form.Show()
-        form.Controls("password").Text = "killer"
-        form.Controls("username").Text = "wasps"
+        form.Controls("username").Text = "killer"
+        form.Controls("password").Text = "wasps"
         CType(form.Controls("enter1"), Button).PerformClick()
         Assert.Equal("Wrong", form.Controls("confirmation").Text)
         Assert.True(form.Visible)
         Assert.DoesNotContain(Application.OpenForms.OfType(Of main)(), Function(f) f.Visible)
 
-        form.Controls("username").Text = "bees"
+        form.Controls("password").Text = "bees"
         CType(form.Controls("enter1"), Button).PerformClick()
         Assert.Equal("Correct", form.Controls("confirmation").Text)
         Assert.False(form.Visible)
@@ -38,8 +38,8 @@ Public Class LoginTests
     Private Shared Sub EnterKillerAndWasps()
         Dim form As New login()
         form.Show()
-        form.Controls("password").Text = "killer"
-        form.Controls("username").Text = "wasps"
+        form.Controls("username").Text = "killer"
+        form.Controls("password").Text = "wasps"
         CType(form.Controls("enter1"), Button).PerformClick()
         AppDomain.CurrentDomain.SetData("confirmation", form.Controls("confirmation").Text)
     End Sub
