@@ -21,11 +21,9 @@ Public Class login
     Dim de3 As String = StrReverse(de2)
 
     Private Sub enter1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles enter1.Click
-        Dim value As String = de3
-
         ' The username box text, then "ofthe", then the password box text, then that suffix, is
         ' the whole string compared with the code in App.config.
-        confirmation.Text = username.Text & "ofthe" & password.Text & value
+        confirmation.Text = username.Text & "ofthe" & password.Text & de3
 
         If count >= 3 Then
 
@@ -71,12 +69,12 @@ Public Class login
     ''' Enter in either box acts as an enter1 click.
     ''' </summary>
     Private Sub username_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles username.KeyPress
-        If e.KeyChar = CType(ChrW(Keys.Enter), Char) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             enter1.PerformClick()
         End If
     End Sub
     Private Sub password_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles password.KeyPress
-        If e.KeyChar = CType(ChrW(Keys.Enter), Char) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             enter1.PerformClick()
         End If
     End Sub
