@@ -1,7 +1,7 @@
 Public Class CalculateFunctions
 
     Public Function Cal_CharToBinary(ByVal CharStr As String) As String
-        Dim tRet, tStr As String
+        Dim tRet As String
         Dim tLen, tX As Integer
         Dim tAry() As String
         Dim tAsc As Integer
