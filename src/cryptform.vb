@@ -3,28 +3,28 @@ Imports System.Text
 Public Class cryptform
 
 
-    Private Sub decrypt_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles decrypt.Click
+    Private Sub decrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles decrypt.Click
 
 
         Dim i, n As Integer
-        Dim aa, finalhex As String
+        Dim hexText, finalhex As String
         decrypt101.Text = Replace$(decrypt102.Text, "XXXencryptedtextXXX", "4", 1)
         decrypt100.Text = StrReverse(decrypt101.Text)
-        aa = decrypt100.Text
+        hexText = decrypt100.Text
         finalhex = ""
         Try
             ' An odd last character has no pair, so Substring throws for it as CInt does for a pair
             ' that is not hex.
-            For i = 0 To (aa.Length - 1) Step 2
-                finalhex = finalhex & Chr(CInt("&H" & aa.Substring(i, 2)))
+            For i = 0 To (hexText.Length - 1) Step 2
+                finalhex = finalhex & Chr(CInt("&H" & hexText.Substring(i, 2)))
             Next i
             decrypt99.Text = finalhex
             'Then we do 2 "hex to ascii" conversions...
             For n = 1 To 2
                 finalhex = ""
-                aa = decrypt98.Text
-                For i = 0 To (aa.Length - 1) Step 2
-                    finalhex = finalhex & Chr(CInt("&H" & aa.Substring(i, 2)))
+                hexText = decrypt98.Text
+                For i = 0 To (hexText.Length - 1) Step 2
+                    finalhex = finalhex & Chr(CInt("&H" & hexText.Substring(i, 2)))
                 Next i
                 decrypt98.Text = StrReverse(decrypt99.Text)
                 decrypt97.Text = finalhex
