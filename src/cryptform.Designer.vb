@@ -177,7 +177,7 @@ Partial Class cryptform
         Me.decrypt96.Size = New System.Drawing.Size(353, 46)
         Me.decrypt96.TabIndex = 65
         '
-        'cryptfrom
+        'cryptform
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -200,7 +200,7 @@ Partial Class cryptform
         Me.Controls.Add(Me.encrypt)
         Me.Controls.Add(Me.decrypt)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
-        Me.Name = "cryptfrom"
+        Me.Name = "cryptform"
         Me.Text = "Crypto"
         Me.TopMost = True
         Me.ResumeLayout(False)

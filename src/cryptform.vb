@@ -72,7 +72,7 @@ Public Class cryptform
         after4.Text = StrReverse(after3.Text)
         after5.Text = Replace$(after4.Text, "4", "XXXencryptedtextXXX", 1)
     End Sub
-    Private Sub cryptfrom_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub cryptform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
