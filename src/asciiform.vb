@@ -41,7 +41,7 @@ Partial Public Class asciiform
         End If
     End Sub
 
-    Private Sub ChangeBinary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub asciiform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 End Class
