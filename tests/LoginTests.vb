@@ -6,15 +6,12 @@ Public Class LoginTests
     Public Sub WrongEntryIsRefusedAndRightOneShowsMain()
         Dim form As New login()
         form.Show()
-        form.Controls("username").Text = "killer"
-        form.Controls("password").Text = "wasps"
-        CType(form.Controls("enter1"), Button).PerformClick()
+        EnterKiller(form, "wasps")
         Assert.Equal("Wrong", form.Controls("confirmation").Text)
         Assert.True(form.Visible)
         Assert.DoesNotContain(Application.OpenForms.OfType(Of main)(), Function(f) f.Visible)
 
-        form.Controls("password").Text = "bees"
-        CType(form.Controls("enter1"), Button).PerformClick()
+        EnterKiller(form, "bees")
         Assert.Equal("Correct", form.Controls("confirmation").Text)
         Assert.False(form.Visible)
         Assert.Contains(Application.OpenForms.OfType(Of main)(), Function(f) f.Visible)
@@ -38,10 +35,14 @@ Public Class LoginTests
     Private Shared Sub EnterKillerAndWasps()
         Dim form As New login()
         form.Show()
-        form.Controls("username").Text = "killer"
-        form.Controls("password").Text = "wasps"
-        CType(form.Controls("enter1"), Button).PerformClick()
+        EnterKiller(form, "wasps")
         AppDomain.CurrentDomain.SetData("confirmation", form.Controls("confirmation").Text)
+    End Sub
+
+    Private Shared Sub EnterKiller(ByVal form As login, ByVal password As String)
+        form.Controls("username").Text = "killer"
+        form.Controls("password").Text = password
+        CType(form.Controls("enter1"), Button).PerformClick()
     End Sub
 
 End Class
